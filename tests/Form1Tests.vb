@@ -1,5 +1,5 @@
 '-----------------------------------------------------------
-'　Form1 の仕事ごとのテスト　(xvfb-run の下で、ALSA_CONFIG_PATH は stubs/asound.conf)
+'　Form1 の仕事ごとのテスト　(X ディスプレイの下で、ALSA_CONFIG_PATH は stubs/asound.conf)
 '-----------------------------------------------------------
 Public Class Form1Tests
     ' Lets Timer1 tick until done() holds, for five seconds at the most.
