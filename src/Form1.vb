@@ -152,15 +152,16 @@ Public Class Form1
         Dim yYear, yDate, yTime As String
         Dim year, month, day, hour, minute, sec, week As Long
         Dim vanatimestart, vanatimeday As Long
+        Dim nowtime As Date = Date.Now
 
-        year = DateAndTime.Year(Date.Today)
-        month = DateAndTime.Month(Date.Today)
-        day = DateAndTime.Day(Date.Today)
+        year = DateAndTime.Year(nowtime)
+        month = DateAndTime.Month(nowtime)
+        day = DateAndTime.Day(nowtime)
         ' Weekday gives 1 for Sunday, which matches youbi(1) = "日".
-        week = DateAndTime.Weekday(Date.Today)
-        hour = DateAndTime.Hour(Date.Now)
-        minute = DateAndTime.Minute(Date.Now)
-        sec = DateAndTime.Second(Date.Now)
+        week = DateAndTime.Weekday(nowtime)
+        hour = DateAndTime.Hour(nowtime)
+        minute = DateAndTime.Minute(nowtime)
+        sec = DateAndTime.Second(nowtime)
 
         yYear = Str(year)
         yDate = Fix2(month) & "/" & Fix2(day) & "(" & youbi(week) & ")"
