@@ -48,7 +48,7 @@ Public Class Form1
             m += 12
         End If
         '年、月、日からユリウス日を求める
-        jd = CLng(365 * yy + Int(yy / 4) - Int(yy / 100) + Int(yy / 400) + Int(306 * (m + 1) / 10) + a - 428)
+        jd = 365 * yy + Int(yy / 4) - Int(yy / 100) + Int(yy / 400) + Int(306 * (m + 1) / 10) + a - 428
         ' With this shift 2002-01-01 gives 37257 (yy=2001, m=13: 730365+500-20+5+428+1-428 =
         ' 730851, minus 693594). calcTime uses only differences of this value.
         greDay = jd - 693594
@@ -70,7 +70,7 @@ Public Class Form1
         'その年の元旦のユリウス日
         yd = 365 * (Y - 1) + Int(Y / 4) - Int(Y / 100) + Int(Y / 400) + 31 + 28 + 1
         'その年の何通目の日か
-        a = CLng(d - yd)
+        a = d - yd
         ' yd is the day count of March 1 of year Y, so a counts days from March 1. When a comes
         ' out as -1, the day is taken as the 366th day (Feb 29) of the year before.
         If a = -1 Then
@@ -84,7 +84,7 @@ Public Class Form1
                 Exit For
             End If
         Next
-        a = CLng(a - (Int(306 * (m + 1) / 10) - 122 - 1)) '年の何通目の日から月の初日を引いて日にちを求める
+        a = a - (Int(306 * (m + 1) / 10) - 122 - 1) '年の何通目の日から月の初日を引いて日にちを求める
 
         If m > 12 Then
             Y += 1
@@ -108,9 +108,7 @@ Public Class Form1
     ''' Only values 0–99 come out right.
     ''' </summary>
     Function Fix2(ByVal v As Integer) As String
-        Dim ret As String
-        ret = Strings.Right(Str(v + 100), 2)
-        Fix2 = ret
+        Fix2 = Strings.Right(Str(v + 100), 2)
     End Function
     '-----------------------------------------------------------
     '　Vana'Time
@@ -174,21 +172,19 @@ Public Class Form1
         vanatimeday = greDay(year, month, day) * 86400 + (hour * 3600 + minute * 60 + sec)
         ' Earth seconds since 2002-01-01 00:00 local time. Every ship, moon and timer calculation
         ' works on this scale.
-        ofset = (vanatimeday - vanatimestart)
+        ofset = vanatimeday - vanatimestart
 
         vanaTimeCalc(ofset)
     End Sub
 
     Function StrSet() As String
         Dim yyyymmdd, yyyymmdd1, yyyymmdd2 As String
-        Dim strretn As String
 
         yyyymmdd1 = Str(cYear) & "/" & Fix2(cMonth) & "/" & Fix2(cDay)
-        yyyymmdd2 = ("(" & youbi(cWeek + 1)) & ")"
+        yyyymmdd2 = "(" & youbi(cWeek + 1) & ")"
 
         yyyymmdd = yyyymmdd1 & yyyymmdd2 & Fix2(cHour) & ":" & Fix2(cMin) & ":" & Fix2(cSec)
-        strretn = yyyymmdd
-        StrSet = strretn
+        StrSet = yyyymmdd
     End Function
     '------------------------------------------------------------
     Function sipTimeCalc(ByVal ofsetx As Long) As String
@@ -203,11 +199,9 @@ Public Class Form1
     End Function
     '------------------------------------------------------------
     Function airSipBase(ByVal ofsetx As Long) As Long
-        Dim tmp As Long
         ' 864 earth seconds is 6 Vana'diel hours. Returns the next multiple strictly after ofsetx:
         ' 100 gives 864, and 864 gives 1728.
-        tmp = Int((ofsetx + 864) / 864) * 864
-        airSipBase = tmp
+        airSipBase = Int((ofsetx + 864) / 864) * 864
 
     End Function
     Function getJB(ByVal ofsetx As Long) As String 'Jeuno-Bastok
