@@ -119,27 +119,27 @@ Public Class Form1
         Dim tmp As Long = offset
         Dim yTime As String
         Dim vWeek() As String = {"火", "土", "水", "風", "氷", "雷", "光", "闇"}
-        Dim vDate() As String = {"新月(朔)", "三日月　", "七日月　", "上弦の月", _
+        Dim vMoon() As String = {"新月(朔)", "三日月　", "七日月　", "上弦の月", _
                                  "十日夜　", "十三夜　", "満月　　", "十六夜　", _
                                  "居待月　", "下弦の月", "二十日余", "二十六夜"}
 
         ' One earth second is 25 Vana'diel seconds.
         tmp = tmp * 25
-        Dim vSec, vMin, vHour, vDay, vWday, vMon, vMonth, vYear As Long
+        Dim vSec, vMin, vHour, vDay, vWday, vPhase, vMonth, vYear As Long
         vSec = tmp Mod 60 : tmp = Int(tmp / 60)
         vMin = tmp Mod 60 : tmp = Int(tmp / 60)
         vHour = tmp Mod 24 : tmp = Int(tmp / 24)
         vWday = tmp Mod 8
         ' The phase steps every 7 Vana'diel days through 12 names, an 84-day cycle. Weekdays use 8
         ' names, and months are 30 days in a 360-day year.
-        vMon = Int(tmp / 7) Mod 12
+        vPhase = Int(tmp / 7) Mod 12
         vDay = 1 + tmp Mod 30 : tmp = Int(tmp / 30)
         vMonth = 1 + (tmp Mod 12)
         ' ofset 0 shows 886/01/01(火) 00:00:00 and 新月(朔).
         vYear = 886 + Int(tmp / 12)
 
         yDate = Str(vYear) & "/" & Fix2(vMonth) & "/" & Fix2(vDay) & "(" & vWeek(vWday) & ")"
-        yMoon = vDate(vMon)
+        yMoon = vMoon(vPhase)
         yTime = Fix2(vHour) & ":" & Fix2(vMin) & ":" & Fix2(vSec)
         Label3.Text = yDate
         Label7.Text = yMoon
