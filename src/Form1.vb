@@ -187,7 +187,7 @@ Public Class Form1
         StrSet = yyyymmdd
     End Function
     '------------------------------------------------------------
-    Function sipTimeCalc(ByVal ofsetx As Long) As String
+    Function shipTimeCalc(ByVal ofsetx As Long) As String
         ' 1152 earth seconds is 8 Vana'diel hours. This rounds up to the next multiple strictly
         ' after ofsetx, so 0 gives 1152 and 1152 gives 2304.
         Dim stCount As Long = Int((ofsetx + 1152) / 1152) * 1152
@@ -195,66 +195,66 @@ Public Class Form1
         ' 2002-01-01 before subtracting 693594, so adding it puts a 2002-based offset onto the
         ' scale getDate decodes.
         getDate(stCount + 63145526400)
-        sipTimeCalc = StrSet()
+        shipTimeCalc = StrSet()
     End Function
     '------------------------------------------------------------
-    Function airSipBase(ByVal ofsetx As Long) As Long
+    Function airShipBase(ByVal ofsetx As Long) As Long
         ' 864 earth seconds is 6 Vana'diel hours. Returns the next multiple strictly after ofsetx:
         ' 100 gives 864, and 864 gives 1728.
-        airSipBase = Int((ofsetx + 864) / 864) * 864
+        airShipBase = Int((ofsetx + 864) / 864) * 864
 
     End Function
     Function getJB(ByVal ofsetx As Long) As String 'Jeuno-Bastok
         ' Shifting by 612 before and after rounding gives the next time after ofsetx whose
         ' remainder mod 864 is 612. For ofsetx 1000: 388 rounds to 864, plus 612 is 1476.
-        Dim stCount As Long = airSipBase(ofsetx - 612) + 612
+        Dim stCount As Long = airShipBase(ofsetx - 612) + 612
         getDate(stCount + 63145526400)
         getJB = StrSet()
     End Function
     Function getJS(ByVal ofsetx As Long) As String 'Jeuno-Sand
-        Dim stCount As Long = airSipBase(ofsetx - 180) + 180
+        Dim stCount As Long = airShipBase(ofsetx - 180) + 180
         getDate(stCount + 63145526400)
         getJS = StrSet()
     End Function
     Function getJW(ByVal ofsetx As Long) As String 'Jeuno-Wind
-        Dim stCount As Long = airSipBase(ofsetx - 396) + 396
+        Dim stCount As Long = airShipBase(ofsetx - 396) + 396
         getDate(stCount + 63145526400)
         getJW = StrSet()
     End Function
     Function getJK(ByVal ofsetx As Long) As String 'Jeuno-Kazham
-        Dim stCount As Long = airSipBase(ofsetx - 816) + 816
+        Dim stCount As Long = airShipBase(ofsetx - 816) + 816
         getDate(stCount + 63145526400)
         getJK = StrSet()
     End Function
     Function getBJ(ByVal ofsetx As Long) As String 'Bastok-Jeuno
-        Dim stCount As Long = airSipBase(ofsetx - 168) + 168
+        Dim stCount As Long = airShipBase(ofsetx - 168) + 168
         getDate(stCount + 63145526400)
         getBJ = StrSet()
     End Function
     Function getSJ(ByVal ofsetx As Long) As String 'Sand-Jeuno
-        Dim stCount As Long = airSipBase(ofsetx - 600) + 600
+        Dim stCount As Long = airShipBase(ofsetx - 600) + 600
         getDate(stCount + 63145526400)
         getSJ = StrSet()
     End Function
     Function getWJ(ByVal ofsetx As Long) As String 'Wind-Jeuno
-        Dim stCount As Long = airSipBase(ofsetx - 828) + 828
+        Dim stCount As Long = airShipBase(ofsetx - 828) + 828
         getDate(stCount + 63145526400)
         getWJ = StrSet()
     End Function
     Function getKJ(ByVal ofsetx As Long) As String 'Kazham-Jeuno
-        Dim stCount As Long = airSipBase(ofsetx - 396) + 396
+        Dim stCount As Long = airShipBase(ofsetx - 396) + 396
         getDate(stCount + 63145526400)
         getKJ = StrSet()
     End Function
     '------------------------------------------------------------
     Sub ShipCalc()
-        Lship1.Text = sipTimeCalc(ofset)
-        Lship2.Text = sipTimeCalc(ofset + 1152)
-        Lship3.Text = sipTimeCalc(ofset + 2304)
-        Lship4.Text = sipTimeCalc(ofset + 3456)
-        Lship5.Text = sipTimeCalc(ofset + 4608)
-        Lship6.Text = sipTimeCalc(ofset + 5760)
-        Lship7.Text = sipTimeCalc(ofset + 6912)
+        Lship1.Text = shipTimeCalc(ofset)
+        Lship2.Text = shipTimeCalc(ofset + 1152)
+        Lship3.Text = shipTimeCalc(ofset + 2304)
+        Lship4.Text = shipTimeCalc(ofset + 3456)
+        Lship5.Text = shipTimeCalc(ofset + 4608)
+        Lship6.Text = shipTimeCalc(ofset + 5760)
+        Lship7.Text = shipTimeCalc(ofset + 6912)
 
     End Sub
     '-----------------------------------------------------------

@@ -51,9 +51,9 @@ Public Class Form1Tests
     <Fact>
     Sub ShipDepartsEveryEightVanaHoursStrictlyAfter()
         Using f As New Form1
-            Assert.Equal(" 2002/01/01(火)00:19:12", f.sipTimeCalc(0))
-            Assert.Equal(" 2002/01/01(火)00:38:24", f.sipTimeCalc(1152))
-            Assert.Equal(" 2002/01/02(水)00:00:00", f.sipTimeCalc(86399))
+            Assert.Equal(" 2002/01/01(火)00:19:12", f.shipTimeCalc(0))
+            Assert.Equal(" 2002/01/01(火)00:38:24", f.shipTimeCalc(1152))
+            Assert.Equal(" 2002/01/02(水)00:00:00", f.shipTimeCalc(86399))
         End Using
     End Sub
 
